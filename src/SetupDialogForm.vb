@@ -30,6 +30,13 @@ Partial Public Class SetupDialogForm
     End Sub
 
     Private Sub SetupDialogForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding constructor drops formattingEnabled, so text that doesn't parse (an
+        ' emptied MaxStep box) throws; set it again so the setting just keeps its value.
+        For Each c As Control In Controls
+            For Each b As Binding In c.DataBindings
+                b.FormattingEnabled = True
+            Next
+        Next
         ' Retrieve the current settings into the user interface
         BuildSerialPortComboBox()
         ' Setting the index raises SelectedIndexChanged, which overwrites textBox1 and the bound
