@@ -382,7 +382,7 @@ Partial Class SetupDialogForm
         Me.MinimizeBox = False
         Me.Name = "SetupDialogForm"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "AGF_AP_LX200 Focuser Setup"
         Me.TableLayoutPanel1.ResumeLayout(False)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -40,8 +40,13 @@ Partial Public Class SetupDialogForm
         ' Retrieve the current settings into the user interface
         BuildSerialPortComboBox()
         ' Setting the index raises SelectedIndexChanged, which overwrites textBox1 and the bound
-        ' CommPort with the port at that index in the freshly built list.
-        ComboBoxCom.SelectedIndex = My.Settings.CommPortIndex   ' get selected COM port
+        ' CommPort with the port at that index; when the detected ports have changed, the stored
+        ' index may name another port, so then the stored port is looked up instead.
+        Dim portIndex As Integer = My.Settings.CommPortIndex
+        If portIndex < 0 OrElse portIndex >= ComboBoxCom.Items.Count OrElse Trim(Microsoft.VisualBasic.Left(CStr(ComboBoxCom.Items.Item(portIndex)), 6)) <> My.Settings.CommPort Then
+            portIndex = ComboBoxCom.FindStringExact(My.Settings.CommPort)
+        End If
+        ComboBoxCom.SelectedIndex = portIndex                   ' get selected COM port
         CheckBoxFast.Checked = My.Settings.Fast                 ' get Fast state
         CheckBoxAGF.Checked = My.Settings.AGFbox                ' get AGF box state
         If My.Settings.FocusMotor = 2 Then                      ' get Focus motor
@@ -141,7 +146,7 @@ Partial Public Class SetupDialogForm
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         'Default
-        TextBox4.Text = CDbl(TextBox2.Text) / 2
+        TextBox4.Text = My.Settings.MaxStep / 2
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click

@@ -42,7 +42,7 @@ Public Class SetupDialogFormTests
 
     <Fact>
     Public Sub J1_OpenShowsStoredSettingsAndSelectsStoredPort()
-        Settings.CommPort = "COM7" : Settings.CommPortIndex = 12 : Settings.MaxStep = 9000
+        Settings.CommPort = "COM12" : Settings.CommPortIndex = 12 : Settings.MaxStep = 9000
         Settings.StepSize = 20 : Settings.MaxIncrement = 4000 : Settings.Position = 3000
         Settings.Fast = True : Settings.AGFbox = True : Settings.FocusMotor = 2
         Open()
@@ -61,6 +61,15 @@ Public Class SetupDialogFormTests
         Assert.True(Ctl(Of CheckBox)("CheckBoxAGF").Checked)
         Assert.True(Ctl(Of RadioButton)("RadioButton2").Checked)
         Assert.Equal(New Size(48, 56), Ctl(Of PictureBox)("PictureBox1").Image.Size)
+    End Sub
+
+    <Fact>
+    Public Sub J1_StoredPortIsSelectedWhenDetectedPortsWereRemoved()
+        ' COM255 was stored at index 257 while two ports were detected; none are now.
+        Settings.CommPort = "COM255" : Settings.CommPortIndex = 257
+        Open()
+        Assert.Equal(255, Combo().SelectedIndex)
+        Assert.Equal("COM255", Settings.CommPort)
     End Sub
 
     <Fact>
@@ -94,6 +103,9 @@ Public Class SetupDialogFormTests
         Assert.Equal(8000, Settings.MaxIncrement)
         Ctl(Of Button)("Button4").PerformClick()
         Assert.Equal("4000", Ctl(Of TextBox)("TextBox4").Text)
+        Assert.Equal(4000, Settings.Position)
+        Ctl(Of TextBox)("TextBox2").Text = ""
+        Ctl(Of Button)("Button4").PerformClick()
         Assert.Equal(4000, Settings.Position)
         Ctl(Of NumericUpDown)("NumericUpDown3").Value = 50
         Ctl(Of Button)("Button5").PerformClick()
@@ -173,6 +185,8 @@ Public Class SetupDialogFormTests
 
     <Fact>
     Public Sub J7_DetectedPortsListedFirstSortedAndSelectable()
+        ' COM3 was stored when it was the only detected port; COM10 now comes before it.
+        Settings.CommPort = "COM3" : Settings.CommPortIndex = 0
         Dim devices As String = Path.GetTempFileName()
         File.WriteAllLines(devices, {"USB Serial Device (COM3)" & vbTab & "OK", "USB-to-Serial Comm Port (COM10)" & vbTab & "OK",
                                      "Bluetooth Link (COM5)" & vbTab & "Error", "USB Input Device" & vbTab & "OK"})
@@ -184,9 +198,9 @@ Public Class SetupDialogFormTests
         Assert.Equal("COM3     USB Serial Device", Combo().Items(1))
         Assert.Equal("_____", Combo().Items(2))
         Assert.Equal("COM1", Combo().Items(3))
-        Assert.Equal("COM10", Settings.CommPort)
-        Combo().SelectedIndex = 1
-        Assert.Equal("COM3", Ctl(Of TextBox)("textBox1").Text)
         Assert.Equal("COM3", Settings.CommPort)
+        Combo().SelectedIndex = 0
+        Assert.Equal("COM10", Ctl(Of TextBox)("textBox1").Text)
+        Assert.Equal("COM10", Settings.CommPort)
     End Sub
 End Class
