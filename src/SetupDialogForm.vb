@@ -114,8 +114,7 @@ Partial Public Class SetupDialogForm
             ' Default string order, so "COM10" sorts before "COM2".
             SerialPortNameList.Sort()
         Catch e As Exception
-            Dim ErrMsg As String = "Error getting com ports: " & e.Message
-            MsgBox(ErrMsg)
+            MsgBox("Error getting com ports: " & e.Message)
         End Try
     End Sub
 
