@@ -41,7 +41,7 @@ Public Class SetupDialogFormTests
     End Function
 
     <Fact>
-    Public Sub J1_OpenShowsStoredSettingsAndSelectsStoredPort()
+    Public Sub OpenShowsStoredSettingsAndSelectsStoredPort()
         Settings.CommPort = "COM12" : Settings.CommPortIndex = 12 : Settings.MaxStep = 9000
         Settings.StepSize = 20 : Settings.MaxIncrement = 4000 : Settings.Position = 3000
         Settings.Fast = True : Settings.AGFbox = True : Settings.FocusMotor = 2
@@ -64,7 +64,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J1_StoredPortIsSelectedWhenDetectedPortsWereRemoved()
+    Public Sub StoredPortIsSelectedWhenDetectedPortsWereRemoved()
         ' COM255 was stored at index 257 while two ports were detected; none are now.
         Settings.CommPort = "COM255" : Settings.CommPortIndex = 257
         Open()
@@ -73,7 +73,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J1_FocusMotorOtherThanTwoChecksMotorOne()
+    Public Sub FocusMotorOtherThanTwoChecksMotorOne()
         Settings.FocusMotor = 3
         Open()
         Assert.True(Ctl(Of RadioButton)("RadioButton1").Checked)
@@ -81,7 +81,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J2_ChoosingPortSetsItAndSeparatorKeepsItWithMessage()
+    Public Sub ChoosingPortSetsItAndSeparatorKeepsItWithMessage()
         Settings.CommPortIndex = 1
         Open()
         Dim message As Label = Ctl(Of Label)("LabelMessage")
@@ -96,7 +96,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J3_DefaultButtonsSetValuesAndBoundSettings()
+    Public Sub DefaultButtonsSetValuesAndBoundSettings()
         Open()
         Ctl(Of TextBox)("TextBox2").Text = "8000"
         Ctl(Of Button)("Button3").PerformClick()
@@ -116,7 +116,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J4_EditingBoxesUpdatesBoundSettings()
+    Public Sub EditingBoxesUpdatesBoundSettings()
         Open()
         Ctl(Of TextBox)("textBox1").Text = "COM9"
         Ctl(Of TextBox)("TextBox2").Text = "1234"
@@ -131,7 +131,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J4_TextThatIsNoNumberKeepsTheSetting()
+    Public Sub TextThatIsNoNumberKeepsTheSetting()
         Open()
         Ctl(Of TextBox)("TextBox2").Text = "1234"
         Ctl(Of TextBox)("TextBox2").Text = ""
@@ -139,7 +139,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J5_OkStoresChoicesAndTheyShowAfterSaveAndReload()
+    Public Sub OkStoresChoicesAndTheyShowAfterSaveAndReload()
         Open()
         Combo().SelectedIndex = 3
         Ctl(Of CheckBox)("CheckBoxFast").Checked = True
@@ -163,7 +163,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J5_SettingsLeftAtDefaultAreSavedAsThemselves()
+    Public Sub SettingsLeftAtDefaultAreSavedAsThemselves()
         Open()
         Ctl(Of Button)("OK_Button").PerformClick()
         Settings.Save()
@@ -172,7 +172,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J5_CancelStillStoresChoices()
+    Public Sub CancelStillStoresChoices()
         Settings.FocusMotor = 2
         Open()
         Ctl(Of CheckBox)("CheckBoxFast").Checked = True
@@ -184,7 +184,7 @@ Public Class SetupDialogFormTests
     End Sub
 
     <Fact>
-    Public Sub J7_DetectedPortsListedFirstSortedAndSelectable()
+    Public Sub DetectedPortsListedFirstSortedAndSelectable()
         ' COM3 was stored when it was the only detected port; COM10 now comes before it.
         Settings.CommPort = "COM3" : Settings.CommPortIndex = 0
         Dim devices As String = Path.GetTempFileName()
