@@ -43,7 +43,7 @@ Partial Public Class SetupDialogForm
         ' CommPort with the port at that index; when the detected ports have changed, the stored
         ' index may name another port, so then the stored port is looked up instead.
         Dim portIndex As Integer = My.Settings.CommPortIndex
-        If portIndex < 0 OrElse portIndex >= ComboBoxCom.Items.Count OrElse Trim(Microsoft.VisualBasic.Left(CStr(ComboBoxCom.Items.Item(portIndex)), 6)) <> My.Settings.CommPort Then
+        If portIndex < 0 OrElse portIndex >= ComboBoxCom.Items.Count OrElse PortNameAt(portIndex) <> My.Settings.CommPort Then
             portIndex = ComboBoxCom.FindStringExact(My.Settings.CommPort)
         End If
         ComboBoxCom.SelectedIndex = portIndex                   ' get selected COM port
@@ -122,11 +122,15 @@ Partial Public Class SetupDialogForm
         'get current name and select in texbox1 to create driver
         Dim s As String
         LabelMessage.Visible = False
-        ' Combo text starts with the port name, so the first six characters trimmed give the port,
-        ' e.g. "COM12     USB..." becomes "COM12".
-        s = Trim(Microsoft.VisualBasic.Left(CStr(ComboBoxCom.Items.Item(ComboBoxCom.SelectedIndex)), 6))
+        s = PortNameAt(ComboBoxCom.SelectedIndex)
         If s <> "_____" Then textBox1.Text = s Else LabelMessage.Text = "Seperator is not a valid com port" : LabelMessage.Visible = True
     End Sub
+
+    ' Combo text starts with the port name, so the first six characters trimmed give the port,
+    ' e.g. "COM12     USB..." becomes "COM12".
+    Private Function PortNameAt(ByVal index As Integer) As String
+        Return Trim(Microsoft.VisualBasic.Left(CStr(ComboBoxCom.Items.Item(index)), 6))
+    End Function
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         'Reset default
